@@ -145,9 +145,17 @@ Public Class SendEmail_Expressions
                                                 ' location, served from slot 4.
                                                 Return currentContext.GetLocation(Of String)(New Global.System.Func(Of String)(AddressOf currentContext.ValueType___Expr9Get), New Global.System.Action(Of String)(AddressOf currentContext.ValueType___Expr9Set), expressionId, Me.rootActivity, activityContext)
                                             Else
-                                                ' Any id outside 0 to 9 yields Nothing rather than
-                                                ' throwing.
-                                                Return Nothing
+                                                If (expressionId = 10) Then
+                                                    Dim compiledDataContexts() As Global.System.Activities.XamlIntegration.CompiledDataContext = SendEmail_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+                                                    If (CType((compiledDataContexts(0)),SendEmail_Expressions_TypedDataContext2_ForReadOnly) Is Nothing) Then
+                                                        compiledDataContexts(0) = New SendEmail_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                                                    End If
+                                                    Return CType((compiledDataContexts(0)),SendEmail_Expressions_TypedDataContext2_ForReadOnly).ValueType___Expr10Get
+                                                Else
+                                                    ' Any id outside 0 to 10 yields Nothing rather than
+                                                    ' throwing.
+                                                    Return Nothing
+                                                End If
                                             End If
                                         End If
                                     End If
@@ -209,7 +217,12 @@ Public Class SendEmail_Expressions
                                                 Dim context As SendEmail_Expressions_TypedDataContext7 = New SendEmail_Expressions_TypedDataContext7(locations, true)
                                                 Return context.GetLocation(Of String)(New Global.System.Func(Of String)(AddressOf context.ValueType___Expr9Get), New Global.System.Action(Of String)(AddressOf context.ValueType___Expr9Set))
                                             Else
-                                                Return Nothing
+                                                If (expressionId = 10) Then
+                                                    Dim context As SendEmail_Expressions_TypedDataContext2_ForReadOnly = New SendEmail_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+                                                    Return context.ValueType___Expr10Get
+                                                Else
+                                                    Return Nothing
+                                                End If
                                             End If
                                         End If
                                     End If
@@ -295,6 +308,12 @@ Public Class SendEmail_Expressions
             expressionId = 9
             Return true
         End If
+        If ((isReference = false)  _
+                    AndAlso (expressionText = "__QuabeDex.SendEmail__.CompilationFlags.EnableCurrentDirectoryWrapper")  _
+                    AndAlso SendEmail_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)) Then
+            expressionId = 10
+            Return true
+        End If
         ' With no match, the id is set to -1 and False tells the caller this root cannot evaluate
         ' the text.
         expressionId = -1
@@ -358,7 +377,11 @@ Public Class SendEmail_Expressions
                                             If (expressionId = 9) Then
                                                 Return New SendEmail_Expressions_TypedDataContext7(locationReferences).__Expr9GetTree
                                             Else
-                                                Return Nothing
+                                                If (expressionId = 10) Then
+                                                    Return New SendEmail_Expressions_TypedDataContext2_ForReadOnly(locationReferences).__Expr10GetTree
+                                                Else
+                                                    Return Nothing
+                                                End If
                                             End If
                                         End If
                                     End If
@@ -925,6 +948,21 @@ Public Class SendEmail_Expressions
         Public Function ValueType___Expr6Get() As String
             MyBase.GetValueTypeValues
             Return Me.__Expr6Get
+        End Function
+        
+        Friend Function __Expr10GetTree() As Global.System.Linq.Expressions.Expression
+            Dim expression As Global.System.Linq.Expressions.Expression(Of Global.System.Func(Of Boolean)) = Function() True
+            Return MyBase.RewriteExpressionTree(expression)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr10Get() As Boolean
+            Return True
+        End Function
+        
+        Public Function ValueType___Expr10Get() As Boolean
+            MyBase.GetValueTypeValues
+            Return Me.__Expr10Get
         End Function
         
         Public Shared Overloads Function Validate(ByVal locationReferences As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean

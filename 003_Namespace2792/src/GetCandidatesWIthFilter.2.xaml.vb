@@ -290,6 +290,11 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
             New GetCandidatesWIthFilter_Expressions_TypedDataContext23(locationReferences)
             Return dataContext.__Expr52GetTree
         End If
+        If (expressionId = 53) Then
+            Dim dataContext As GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly = _
+            New GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly(locationReferences)
+            Return dataContext.__Expr53GetTree
+        End If
         ' Any id that matches none of the branches above gets Nothing rather than an exception.
         Return Nothing
     End Function

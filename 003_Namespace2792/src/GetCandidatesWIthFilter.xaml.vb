@@ -23,7 +23,7 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
     <System.ComponentModel.BrowsableAttribute(False)>  _
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Public Function InvokeExpression(ByVal expressionId As Integer, ByVal locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.Location)) As Object Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.InvokeExpression
-        ' Each branch returns immediately and every id from 0 to 52 has exactly one branch, so
+        ' Each branch returns immediately and every id from 0 to 53 has exactly one branch, so
         ' order only matters for speed. Adding an id means adding one branch with the matching
         ' context and, for targets, the matching type.
         If (expressionId = 0) Then
@@ -280,7 +280,12 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
             Dim AttributeValueContext As GetCandidatesWIthFilter_Expressions.GetCandidatesWIthFilter_Expressions_TypedDataContext23 = New GetCandidatesWIthFilter_Expressions.GetCandidatesWIthFilter_Expressions_TypedDataContext23(locations, True)
             Return AttributeValueContext.GetLocation(Of System.String)(AddressOf AttributeValueContext.ValueType___Expr52Get, AddressOf AttributeValueContext.ValueType___Expr52Set)
         End If
-        ' An id outside 0 to 52 matches no branch and returns Nothing rather than throwing. A
+        If (expressionId = 53) Then
+            ' Id 53, the wrapper flag, reads the read-only form of context 2 like ids 1, 2 and 49.
+            Dim AttributeValueContext As GetCandidatesWIthFilter_Expressions.GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly = New GetCandidatesWIthFilter_Expressions.GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return AttributeValueContext.ValueType___Expr53Get()
+        End If
+        ' An id outside 0 to 53 matches no branch and returns Nothing rather than throwing. A
         ' mismatch between the workflow's numbering and this table therefore shows up as a
         ' null value or location, not as an error raised here.
         Return Nothing

@@ -452,6 +452,15 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
                 return true
             End If
         End If
+        ' The flag of the working-directory wrapper, tested by the If in the Try, the Catch and
+        ' the Finally. It reads no variables, so GetRequiredLocations has no entry for id 53.
+        If ((isReference = false)  _
+                    AndAlso (expressionText = "__QuabeDex.GetCandidatesWIthFilter__.CompilationFlags.EnableCurrentDirectoryWrapper")) Then
+            If GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0) Then
+                expressionId = 53
+                return true
+            End If
+        End If
         ' No entry matched. The id is set to -1, and False tells the caller that this root cannot
         ' evaluate the expression.
         expressionId = -1
@@ -460,7 +469,7 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
     
     ''' <summary>
     ''' Lists the variable names that each expression id from CanExecuteExpression reads. Ids with
-    ''' no entry (0 to 3, 40, 50, 52) read no variables and get an empty list, not Nothing.
+    ''' no entry (0 to 3, 40, 50, 52, 53) read no variables and get an empty list, not Nothing.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Activities", "4.0.0.0")>  _
     <System.ComponentModel.BrowsableAttribute(false)>  _

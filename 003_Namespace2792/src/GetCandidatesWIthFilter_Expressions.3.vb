@@ -82,6 +82,23 @@ Partial Public Class GetCandidatesWIthFilter_Expressions
             Return Me.__Expr49Get
         End Function
 
+
+        Friend Function __Expr53GetTree() As System.Linq.Expressions.Expression
+            Return MyBase.RewriteExpressionTree(CType((Function() True), System.Linq.Expressions.Expression(Of System.Func(Of Boolean))))
+        End Function
+
+        <System.Diagnostics.DebuggerHidden()>
+        Public Function __Expr53Get() As Boolean
+            ' The flag text is resolved to the constant True, as when the root was built, so the
+            ' working directory is always switched to the assembly's folder and put back.
+            Return True
+        End Function
+
+        Public Function ValueType___Expr53Get() As Boolean
+            Me.GetValueTypeValues()
+            Return Me.__Expr53Get
+        End Function
+
         Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
             If validateLocationCount AndAlso (locationReferences.Count < 3) Then
                 Return False

@@ -415,8 +415,15 @@ If (cc(23) Is Nothing) Then
 	cc(23) = New GetCandidatesWIthFilter_Expressions_TypedDataContext23(locations, activityContext, True)
 End If
 Return CType(cc(23),GetCandidatesWIthFilter_Expressions_TypedDataContext23).GetLocation(Of String)(AddressOf CType(cc(23),GetCandidatesWIthFilter_Expressions_TypedDataContext23).ValueType___Expr52Get, AddressOf CType(cc(23),GetCandidatesWIthFilter_Expressions_TypedDataContext23).ValueType___Expr52Set, expressionId, Me.rootActivity, activityContext)
+ElseIf (expressionId = 53) Then
+' Id 53, the wrapper flag, shares slot 1 with ids 1, 2 and 49.
+Dim cc As Global.System.Activities.XamlIntegration.CompiledDataContext() = GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 24)
+If (cc(1) Is Nothing) Then
+	cc(1) = New GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, True)
+End If
+Return CType(cc(1),GetCandidatesWIthFilter_Expressions_TypedDataContext2_ForReadOnly).ValueType___Expr53Get()
 Else
-' Any id outside 0 to 52 returns Nothing rather than raising an error. A caller holding an id with
+' Any id outside 0 to 53 returns Nothing rather than raising an error. A caller holding an id with
 ' no branch gets an empty result, and if that result is used as a Location, the failure appears
 ' later.
 Return Nothing

@@ -61,7 +61,7 @@ namespace QuabeDex
             Implementation = () => GetImplementation();
             // Binds the compiled form of this activity's expressions, so the Visual Basic text is
             // not compiled when the workflow runs.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_1ce8.AddWorkingHours_Expressions(this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_7628.AddWorkingHours_Expressions(this));
         }
         
         /// <summary>

@@ -166,7 +166,7 @@ namespace QuabeDex
       this.Implementation = new Func<Activity>(this.GetImplementation);
       // Expressions are run through the precompiled root rather than compiled at run time.
       // Changing any ExpressionText then requires that root to match.
-      System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation((object)this, (System.Activities.XamlIntegration.ICompiledExpressionRoot)new Namespace_b792.ExtractCandidateLog_Expressions((System.Activities.Activity)this));
+      System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation((object)this, (System.Activities.XamlIntegration.ICompiledExpressionRoot)new Namespace_39b4.ExtractCandidateLog_Expressions((System.Activities.Activity)this));
     }
 
     /// <summary>

@@ -53,7 +53,7 @@ namespace QuabeDex
             this.Implementation = new Func<Activity>(this.GetImplementation);
             // Registers the compiled expression root, so the expression texts are served from
             // compiled code rather than parsed at run time.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_c8ae.ExtractOrderInfo_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_e84b.ExtractOrderInfo_Expressions(this));
         }
 
         private Activity GetImplementation()

@@ -261,7 +261,7 @@ TextExpression.SetReferencesForImplementation(this, new List<AssemblyReference>
 // Attaches the precompiled expression root, so the VB expression texts in the tree run as compiled
 // code and the text is not compiled at run time; any change to an expression text here has to
 // match that root.
-CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, (ICompiledExpressionRoot) new Namespace_843e.GetCandidatesWIthFilter_Expressions((Activity) this));
+CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, (ICompiledExpressionRoot) new Namespace_2792.GetCandidatesWIthFilter_Expressions((Activity) this));
         }
 
         /// <summary>

@@ -115,7 +115,7 @@ namespace QuabeDex
             this.Implementation = this.GetImplementation;
             // Expressions are bound to a compiled root, so the Visual Basic text used here has to
             // match what that root was generated for.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_7589.LogOut_Expressions(this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_d558.LogOut_Expressions(this));
         }
 
         /// <summary>

@@ -105,7 +105,7 @@ namespace QuabeDex {
             // expression root, not parsed at run time. Editing an ExpressionText or an rv resource
             // value without changing Login_Expressions to match leaves the expression with no
             // compiled counterpart.
-            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_e10f.Login_Expressions(this));
+            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_7809.Login_Expressions(this));
         }
         
         /// <summary>

@@ -70,6 +70,7 @@ namespace QuabeDex
       TextExpression.SetReferencesForImplementation(this, references);
 
       Implementation = BuildImplementation;
+      CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_91d3.NavigateToCandidate_Expressions(this));
     }
 
     private Activity BuildImplementation()

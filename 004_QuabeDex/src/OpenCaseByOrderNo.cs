@@ -54,7 +54,7 @@ namespace QuabeDex
             // The VisualBasic expression strings in the tree are evaluated through this compiled
             // expression root. Editing an expression text without regenerating
             // OpenCaseByOrderNo_Expressions leaves the two out of step.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_f98c.OpenCaseByOrderNo_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_d745.OpenCaseByOrderNo_Expressions(this));
         }
         private Activity GetImplementation()
         {

@@ -139,7 +139,7 @@ namespace QuabeDex
             this.Implementation = GetImplementation;
             // Ties the compiled expression class to this activity. Its expressions must match the
             // VB strings in the tree.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_145a.SaveCandidateInfo_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_3f14.SaveCandidateInfo_Expressions(this));
         }
 
         /// <summary>

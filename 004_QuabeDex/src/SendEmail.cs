@@ -68,7 +68,7 @@ namespace QuabeDex
 			Implementation = GetImplementation;
 			// Expressions are evaluated through the compiled expression root rather than parsed at
 			// run time, so the VB expression texts here must match those compiled into it.
-			CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_5d24.SendEmail_Expressions(this));
+			CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_0977.SendEmail_Expressions(this));
 		}
 
 		private System.Activities.Activity GetImplementation()

@@ -112,6 +112,12 @@ Public Class OpenCaseByOrderNo_Expressions
             End If
             Dim dataContext = DirectCast(compiledDataContextCarrier(4), OpenCaseByOrderNo_Expressions_TypedDataContext6)
             Return dataContext.GetLocation(Of String)(New Func(Of String)(AddressOf dataContext.ValueType___Expr9Get), New Action(Of String)(AddressOf dataContext.ValueType___Expr9Set), expressionId, rootActivity, activityContext)
+        ElseIf expressionId = 10 Then
+            Dim compiledDataContextCarrier As CompiledDataContext() = OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, rootActivity, forImplementation, 5)
+            If compiledDataContextCarrier(0) Is Nothing Then
+                compiledDataContextCarrier(0) = New OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Return DirectCast(compiledDataContextCarrier(0), OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly).ValueType___Expr10Get()
         End If
 
         ' Unknown ids return Nothing rather than throwing.
@@ -154,6 +160,9 @@ Public Class OpenCaseByOrderNo_Expressions
         ElseIf expressionId = 9 Then
             Dim dataContext = New OpenCaseByOrderNo_Expressions_TypedDataContext6(locations, true)
             Return dataContext.GetLocation(Of String)(New Func(Of String)(AddressOf dataContext.ValueType___Expr9Get), New Action(Of String)(AddressOf dataContext.ValueType___Expr9Set))
+        ElseIf expressionId = 10 Then
+            Dim dataContext = New OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr10Get()
         End If
 
         ' Unknown ids return Nothing rather than throwing.
@@ -205,6 +214,10 @@ Public Class OpenCaseByOrderNo_Expressions
             Return True
         ElseIf (isReference AndAlso expressionText = "System.Environment.CurrentDirectory" AndAlso OpenCaseByOrderNo_Expressions_TypedDataContext6.Validate(locations, true, 0)) Then
             expressionId = 9
+
+            Return True
+        ElseIf (Not isReference AndAlso expressionText = "__QuabeDex.OpenCaseByOrderNo__.CompilationFlags.EnableCurrentDirectoryWrapper" AndAlso OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)) Then
+            expressionId = 10
 
             Return True
         End If
@@ -259,6 +272,8 @@ Public Class OpenCaseByOrderNo_Expressions
             Return (New OpenCaseByOrderNo_Expressions_TypedDataContext6_ForReadOnly(locationReferences)).__Expr8GetTree()
         ElseIf expressionId = 9 Then
             Return (New OpenCaseByOrderNo_Expressions_TypedDataContext6(locationReferences)).__Expr9GetTree()
+        ElseIf expressionId = 10 Then
+            Return (New OpenCaseByOrderNo_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr10GetTree()
         End If
 
         ' Unknown ids return Nothing rather than throwing.
@@ -807,6 +822,22 @@ Public Class OpenCaseByOrderNo_Expressions
         Public Function ValueType___Expr6Get() As String
         	Me.GetValueTypeValues()
             Return __Expr6Get()
+        End Function
+
+        Friend Function __Expr10GetTree() As System.Linq.Expressions.Expression
+            Dim expressionTree As System.Linq.Expressions.Expression(Of Func(Of Boolean)) = Function() True
+
+            Return MyBase.RewriteExpressionTree(expressionTree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()> _
+        Public Function __Expr10Get() As Boolean
+            Return True
+        End Function
+
+        Public Function ValueType___Expr10Get() As Boolean
+        	Me.GetValueTypeValues()
+            Return __Expr10Get()
         End Function
 
         Shared Overloads Function Validate(ByVal locationReferences As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean

@@ -1,0 +1,111 @@
+// Stand-in of the workflow engine (System.Activities): expression activities and design-time data.
+using System.Collections.Generic;
+using System.Activities.XamlIntegration;
+
+namespace System.Activities.Expressions
+{
+    public sealed class Literal<T> : Activity<T>
+    {
+        public T Value { get; set; }
+
+        protected internal override T Evaluate(ActivityContext context)
+        {
+            return Value;
+        }
+    }
+
+    public sealed class VariableReference<T> : Activity<Location<T>>
+    {
+        public Variable Variable { get; set; }
+
+        protected internal override Location<T> Evaluate(ActivityContext context)
+        {
+            Location location = context.GetLocation(Variable);
+            return location as Location<T> ?? new DelegateLocation<T>(() => (T)location.ValueObject, value => location.ValueObject = value);
+        }
+    }
+
+    /// <summary>Design-time data: which assembly the expressions were compiled against. Only stored.</summary>
+    public class AssemblyReference
+    {
+        public Reflection.AssemblyName AssemblyName { get; set; }
+
+        public Reflection.Assembly Assembly { get; set; }
+
+        public string ExtensionPackagePath { get; set; }
+
+        public string ExtensionPackageName { get; set; }
+    }
+
+    /// <summary>Design-time data: the namespaces and references of the expressions. Only stored.</summary>
+    public static class TextExpression
+    {
+        private static readonly Runtime.CompilerServices.ConditionalWeakTable<object, object> namespaces = new Runtime.CompilerServices.ConditionalWeakTable<object, object>();
+        private static readonly Runtime.CompilerServices.ConditionalWeakTable<object, object> references = new Runtime.CompilerServices.ConditionalWeakTable<object, object>();
+
+        public static void SetNamespacesForImplementation(object target, IList<string> namespaceNames)
+        {
+            namespaces.AddOrUpdate(target, namespaceNames);
+        }
+
+        public static void SetReferencesForImplementation(object target, IList<AssemblyReference> assemblyReferences)
+        {
+            references.AddOrUpdate(target, assemblyReferences);
+        }
+    }
+
+    public static class CompiledExpressionInvoker
+    {
+        /// <summary>The root serves the Visual Basic expressions inside the activity's implementation.</summary>
+        public static void SetCompiledExpressionRootForImplementation(object target, ICompiledExpressionRoot compiledExpressionRoot)
+        {
+            ((Activity)target).CompiledRoot = compiledExpressionRoot;
+        }
+    }
+}
+
+namespace Microsoft.VisualBasic.Activities
+{
+    using System.Activities;
+
+    /// <summary>A Visual Basic value expression, served by the compiled root of the running workflow.</summary>
+    public sealed class VisualBasicValue<TResult> : Activity<TResult>
+    {
+        public VisualBasicValue()
+        {
+        }
+
+        public VisualBasicValue(string expressionText)
+        {
+            ExpressionText = expressionText;
+        }
+
+        public string ExpressionText { get; set; }
+
+        protected internal override TResult Evaluate(ActivityContext context)
+        {
+            return (TResult)Conversion.To(context.EvaluateText(ExpressionText, false), typeof(TResult));
+        }
+    }
+
+    /// <summary>A Visual Basic reference expression: yields the location that it names.</summary>
+    public sealed class VisualBasicReference<TResult> : Activity<Location<TResult>>
+    {
+        public VisualBasicReference()
+        {
+        }
+
+        public VisualBasicReference(string expressionText)
+        {
+            ExpressionText = expressionText;
+        }
+
+        public string ExpressionText { get; set; }
+
+        protected internal override Location<TResult> Evaluate(ActivityContext context)
+        {
+            var location = (Location)context.EvaluateText(ExpressionText, true);
+            return location as Location<TResult> ?? new DelegateLocation<TResult>(() => (TResult)Conversion.To(location.ValueObject, typeof(TResult)), value => location.ValueObject = value);
+        }
+    }
+}
