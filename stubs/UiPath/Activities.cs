@@ -65,7 +65,8 @@ namespace UiPath.Core.Activities
             UiElement element = scope.GetValue(Element);
             string selector = Selectors.Resolve(scope.GetValue(Selector), context);
             description = string.IsNullOrEmpty(selector) ? Describe(element) : selector;
-            if (string.IsNullOrEmpty(selector))
+            // A Target with neither selector nor element is the container in scope (e.g. the attached browser's page).
+            if (string.IsNullOrEmpty(selector) && Element?.Expression != null)
             {
                 return element;
             }
