@@ -65,13 +65,14 @@ namespace UiPath.Core.Activities
             UiElement element = scope.GetValue(Element);
             string selector = Selectors.Resolve(scope.GetValue(Selector), context);
             description = string.IsNullOrEmpty(selector) ? Describe(element) : selector;
-            if (string.IsNullOrEmpty(selector))
-            {
-                return element;
-            }
-            List<XElement> nodes = Selectors.Parse(selector);
             Browser browser = element?.Browser ?? (Browser)context.GetProperty("Browser");
             XElement container = element?.Element ?? ((UiElement)context.GetProperty("Element"))?.Element;
+            if (string.IsNullOrEmpty(selector))
+            {
+                // A Target with neither selector nor element is what the enclosing scope attached to.
+                return element ?? (browser == null || !browser.IsOpen ? null : new UiElement(browser, container ?? browser.Page.Root));
+            }
+            List<XElement> nodes = Selectors.Parse(selector);
             if (nodes.Count > 0 && Selectors.IsTopLevel(nodes[0]))
             {
                 browser = Selectors.FindBrowser(nodes[0]);
