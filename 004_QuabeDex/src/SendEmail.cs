@@ -33,10 +33,10 @@ namespace QuabeDex
 		private const string CurrentDirectoryExpression = "System.Environment.CurrentDirectory";
 
 		[System.ComponentModel.Category("Input")]
-		public InArgument<string> in_Recipient { get; set; }
+		public InArgument<string> in_Template { get; set; }
 
 		[System.ComponentModel.Category("Input")]
-		public InArgument<string> in_Template { get; set; }
+		public InArgument<string> in_Recipient { get; set; }
 
 		private System.Resources.ResourceManager _rm = new System.Resources.ResourceManager("QuabeDex.SendEmail", typeof(SendEmail).Assembly);
 
