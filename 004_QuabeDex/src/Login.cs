@@ -14,19 +14,19 @@ namespace QuabeDex {
         #region XML serialized properties
         
         /// <summary>
-        /// Address opened in a private browser window. It is read only when Open Browser starts, so
-        /// it must be set before this activity runs.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<System.String> in_Url {get; set;}
-        
-        /// <summary>
         /// Used as the text typed into the first text input on the page. When the rv17 condition
         /// holds, the credential step overwrites it with the user name stored in the
         /// "ElvoTix_Credential" asset before the browser opens.
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<System.String> in_Username {get; set;}
+        
+        /// <summary>
+        /// Address opened in a private browser window. It is read only when Open Browser starts, so
+        /// it must be set before this activity runs.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<System.String> in_Url {get; set;}
         
         /// <summary>
         /// Typed into the password field as a SecureString, so the plain text never passes through
