@@ -129,7 +129,7 @@ namespace QuabeDex
       var attachBrowser = new UiPath.Core.Activities.BrowserScope
       {
         DisplayName = "Attach Browser 'Elvotix'",
-        Selector = new InArgument<string>("<html app='Firefox.exe' url='*elvotix.dk*' />"),
+        Selector = new InArgument<string>("<html app='Firefox.exe' url='*elvotix.example*' />"),
         BrowserType = new InArgument<UiPath.Core.BrowserType>(UiPath.Core.BrowserType.Firefox),
         Body = browserBody,
         InformativeScreenshot = "5b3e58487a84d0ca4b29a791be733bc6"
