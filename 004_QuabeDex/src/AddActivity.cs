@@ -416,7 +416,7 @@ namespace QuabeDex
                         {
                             Body = __IOD1Scope_ACTION, Selector = new System.Activities.InArgument<System.String>
                             {
-                                Expression = new System.Activities.Expressions.Literal<System.String> { Value = @"<html app='Firefox.exe' url='*elvotix.dk*' />", Result = null, DisplayName = "Literal<String>" }, EvaluationOrder = -1
+                                Expression = new System.Activities.Expressions.Literal<System.String> { Value = @"<html app='Firefox.exe' url='*elvotix.example*' />", Result = null, DisplayName = "Literal<String>" }, EvaluationOrder = -1
                             }
                             , BrowserType = new System.Activities.InArgument<UiPath.Core.BrowserType>
                             {

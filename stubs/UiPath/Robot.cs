@@ -65,7 +65,7 @@ namespace UiPath.Core.Activities
     /// url='*x*' /&gt;&lt;webctrl tag='A' aaname='Log Ud' /&gt;: a top-level html or wnd node names a browser by
     /// app (without regard to case), url and title; each webctrl node searches inside the previous match for
     /// an element whose attributes equal the given ones ('*' and '?' are wildcards; tag is the element
-    /// name, aaname its text, parentid its parent's id, idx picks the n-th match).
+    /// name, aaname its aria-label or else its text, parentid its parent's id, idx picks the n-th match).
     /// </summary>
     public static class Selectors
     {
@@ -123,6 +123,7 @@ namespace UiPath.Core.Activities
                 case "tag":
                     return element.Name.LocalName.ToUpperInvariant();
                 case "aaname":
+                    return (string)element.Attribute("aria-label") ?? Text(element);
                 case "text":
                     return Text(element);
                 case "parentid":
