@@ -75,7 +75,7 @@ namespace System.Activities
             var outputs = new Dictionary<string, object>();
             foreach (var (property, argument, location) in bindings)
             {
-                if (argument is InArgument)
+                if (typeof(InArgument).IsAssignableFrom(property.PropertyType))
                 {
                     continue;
                 }

@@ -57,7 +57,7 @@ namespace UiPath.Core.Activities
         /// <summary>
         /// The element, or null when it is not there. With <paramref name="withResolver"/> the Target's
         /// arguments are evaluated in a scope that ends with the placeholder resolver, as the robot does for
-        /// SetValue, GetAttribute and Check.
+        /// SetValue, GetValue, GetAttribute and Check.
         /// </summary>
         internal UiElement Find(ActivityContext context, bool withResolver, out string description)
         {
@@ -523,7 +523,7 @@ namespace UiPath.Core.Activities
         {
             UiAction.Run(context, ContinueOnError, () =>
             {
-                UiElement element = Target.Get(context, false, out _);
+                UiElement element = Target.Get(context, true, out _);
                 context.SetValue(Value, (string)element.Element.Attribute("value") ?? Selectors.Text(element.Element));
             });
         }
