@@ -24,7 +24,7 @@ namespace QuabeDex
 {
     /// <summary>
     /// Workflow activity built in code. It attaches to a Firefox window whose url matches the
-    /// candidate portal, saves the record and reports the outcome through its out arguments.
+    /// ElvoTix site, saves the record and reports the outcome through its out arguments.
     /// </summary>
     [Browsable(true)]
     [Category("ElvoTix")]
@@ -435,7 +435,7 @@ namespace QuabeDex
                 (Sequence)Init(new Sequence() {
                   Activities = {
                     (BrowserScope)Init(new BrowserScope() {
-                      Selector = new InArgument<string>(new Literal<string>() { Value = @"<html app='Firefox.exe' url='*candidate-portal.example*' />", DisplayName = @"Literal<String>" }),
+                      Selector = new InArgument<string>(new Literal<string>() { Value = @"<html app='Firefox.exe' url='*elvotix.example*' />", DisplayName = @"Literal<String>" }),
                       BrowserType = new InArgument<BrowserType>(new Literal<BrowserType>() { Value = BrowserType.Firefox, DisplayName = @"Literal<BrowserType>" }),
                       Body = browserBody,
                       InformativeScreenshot = @"5b3e58487a84d0ca4b29a791be733bc6",
