@@ -1273,7 +1273,7 @@ CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, (ICom
                         {
                           Selector = new InArgument<string>()
                           {
-                            Expression = new Literal<string>() { Value = "<html app='Firefox.exe' url='*elvotix.dk*' />", DisplayName = "Literal<String>" },
+                            Expression = new Literal<string>() { Value = "<html app='Firefox.exe' url='*elvotix.example*' />", DisplayName = "Literal<String>" },
                             EvaluationOrder = -1
                           },
                           BrowserType = new InArgument<BrowserType>()

@@ -101,7 +101,7 @@ namespace UiPath.Core.Activities
             {
                 return "(no element)";
             }
-            var head = new XElement(element.Element.Name, element.Element.Attributes());
+            var head = new XElement(element.Element.Name.LocalName, element.Element.Attributes().Where(a => !a.IsNamespaceDeclaration));
             return head.ToString(SaveOptions.DisableFormatting);
         }
     }
