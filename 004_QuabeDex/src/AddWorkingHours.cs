@@ -18,18 +18,18 @@ namespace QuabeDex
     public class AddWorkingHours : System.Activities.Activity
     {
         /// <summary>
-        /// Identifier of the candidate record to open. It is passed by name to NavigateToCandidate
-        /// before any box is ticked.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<string> in_CandidateID { get; set; }
-        
-        /// <summary>
         /// One entry per working-hours option to tick. Each element runs one Check pass. An empty
         /// array ticks nothing, but the record is still saved.
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<string[]> in_WorkingHours { get; set; }
+        
+        /// <summary>
+        /// Identifier of the candidate record to open. It is passed by name to NavigateToCandidate
+        /// before any box is ticked.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<string> in_CandidateID { get; set; }
         
         /// <summary>
         /// Forwarded unchanged to SaveCandidateInfo. That step alone decides whether a save that
