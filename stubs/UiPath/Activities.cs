@@ -65,7 +65,8 @@ namespace UiPath.Core.Activities
             UiElement element = scope.GetValue(Element);
             string selector = Selectors.Resolve(scope.GetValue(Selector), context);
             description = string.IsNullOrEmpty(selector) ? Describe(element) : selector;
-            // A Target with neither selector nor element is the container in scope (e.g. the attached browser's page).
+            // An Element without a selector is that element; a Target with neither is the container in scope
+            // (the scope's element, or the attached browser's page), which the code below finds.
             if (string.IsNullOrEmpty(selector) && Element?.Expression != null)
             {
                 return element;
