@@ -1,6 +1,6 @@
 ''' <summary>
-''' Evaluates the ten expressions of the SendEmail workflow. They are the process working directory
-''' (both read and written), the folder of the activities assembly, the start and end log messages,
+''' Evaluates the eleven expressions of the SendEmail workflow. They are the process working directory
+''' (both read and written), the folder of the activities assembly, the directory flag, the start and end log messages,
 ''' the in_Recipient argument and the ____currentDirectory____ variable. Each id is tied to one data
 ''' context class, and that class knows where its arguments and variables sit in the location list.
 ''' </summary>

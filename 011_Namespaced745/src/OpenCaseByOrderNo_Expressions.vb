@@ -2,7 +2,7 @@ Imports System.Activities
 Imports System.Activities.XamlIntegration
 
 ''' <summary>
-''' Maps each expression text of the step to a numbered compiled form and evaluates it. Ids 0 to 9
+''' Maps each expression text of the step to a numbered compiled form and evaluates it. Ids 0 to 10
 ''' must mean the same expression in CanExecuteExpression, both InvokeExpression overloads,
 ''' GetRequiredLocations and GetExpressionTreeForExpression.
 ''' </summary>
