@@ -43,7 +43,7 @@ namespace System.Activities
         {
             return GetType().GetProperties(BindingFlags.Public | BindingFlags.Instance)
                 .Where(p => typeof(Argument).IsAssignableFrom(p.PropertyType) && p.PropertyType.IsGenericType)
-                .OrderBy(p => p.DeclaringType == GetType() ? 1 : 0).ThenBy(p => p.MetadataToken);
+                .OrderBy(p => p.MetadataToken);
         }
 
         /// <summary>
@@ -121,8 +121,6 @@ namespace System.Activities
     public enum VariableModifiers
     {
         None = 0,
-        Mapped = 1,
-        ReadOnly = 2,
     }
 
     public abstract class LocationReference

@@ -10,10 +10,5 @@ namespace System.Activities
         {
             return workflow.RunImplementation(null, inputs ?? new Dictionary<string, object>());
         }
-
-        public static IDictionary<string, object> Invoke(Activity workflow)
-        {
-            return Invoke(workflow, null);
-        }
     }
 }
