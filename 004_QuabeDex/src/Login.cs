@@ -53,7 +53,7 @@ namespace QuabeDex {
             // also copies it, so it must never be left null.
             this.ConstructorIdRefDictionary = new System.Collections.Generic.Dictionary<object, string>();
             // Default portal address used when the caller does not bind in_Url.
-            var __refInArg21 = "https://portal.example/isak/?module=user&page=Authentication&action=login";
+            var __refInArg21 = "https://elvotix.example/isak/?module=user&page=Authentication&action=login";
             // Display name shown for the default literal in the designer. It has no effect at run
             // time.
             var __refInArg22 = "Literal<String>";

@@ -43,8 +43,6 @@ namespace System.Activities
         /// <summary>A child workflow whose argument is evaluated: its own root serves its constructor defaults.</summary>
         private Activity ArgumentOwner { get; set; }
 
-        internal IList<LocationReference> References => references;
-
         internal IList<Location> Locations => locations;
 
         internal ActivityContext With(LocationReference reference, Location location)

@@ -13,19 +13,19 @@ namespace ElvoTix.Activities.Tests
         private static readonly string[] Steps =
         {
             "Info: Start - ElvoTix_Login",
-            "Open browser: " + Host.Url,
+            "Open browser: {1}",
             "Set value: <webctrl tag='INPUT' type='text' /> = {0}",
             "Type secure text: <webctrl tag='INPUT' type='password' /> = ********",
             "Click: <webctrl parentid='submit' tag='SPAN' />",
             "Info: End - ElvoTix_Login",
         };
 
-        private static void AssertLoggedInAs(System.Xml.Linq.XDocument page, string user, string password)
+        private static void AssertLoggedInAs(System.Xml.Linq.XDocument page, string user, string password, string url = Host.Url)
         {
-            Assert.Equal(Array.ConvertAll(Steps, s => string.Format(s, user)), Host.Log);
+            Assert.Equal(Array.ConvertAll(Steps, s => string.Format(s, user, url)), Host.Log);
             Assert.Equal(user, (string)Host.Element(page, "user").Attribute("value"));
             Assert.Equal(password, (string)Host.Element(page, "pass").Attribute("value"));
-            Assert.Equal(Host.Url, Robot.Browsers[0].Url);
+            Assert.Equal(url, Robot.Browsers[0].Url);
         }
 
         [Fact]
@@ -40,14 +40,14 @@ namespace ElvoTix.Activities.Tests
         }
 
         [Fact]
-        public void WithNeitherUserNameNorPasswordItLogsInWithTheRobotCredential()
+        public void WithNoArgumentsItOpensTheDefaultAddressAndLogsInWithTheRobotCredential()
         {
             var page = Host.Page(Form, open: false);
             Robot.Assets["ElvoTix_Credential"] = new NetworkCredential("robot", "kodeord1");
 
-            Host.Run(new Login(), ("in_Url", Host.Url));
+            Host.Run(new Login());
 
-            AssertLoggedInAs(page, "robot", "kodeord1");
+            AssertLoggedInAs(page, "robot", "kodeord1", "https://elvotix.example/isak/?module=user&page=Authentication&action=login");
         }
 
         [Fact]
