@@ -189,6 +189,12 @@ namespace System.Activities
         {
             return (Location)Activator.CreateInstance(typeof(Location<>).MakeGenericType(type));
         }
+
+        /// <summary>This location as one of type T: itself, or a view that converts its value.</summary>
+        internal Location<T> As<T>()
+        {
+            return this as Location<T> ?? new DelegateLocation<T>(() => (T)Conversion.To(ValueObject, typeof(T)), value => ValueObject = value);
+        }
     }
 
     public class Location<T> : Location

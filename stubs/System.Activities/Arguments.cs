@@ -49,7 +49,7 @@ namespace System.Activities
             Expression = expression;
         }
 
-        public new Activity<T> Expression { get; set; }
+        public Activity<T> Expression { get; set; }
 
         internal override Activity ExpressionActivity => Expression;
 
@@ -81,7 +81,7 @@ namespace System.Activities
             Expression = new VariableReference<T> { Variable = variable };
         }
 
-        public new Activity<Location<T>> Expression { get; set; }
+        public Activity<Location<T>> Expression { get; set; }
 
         internal override Activity ExpressionActivity => Expression;
 
@@ -90,7 +90,7 @@ namespace System.Activities
 
     public sealed class InOutArgument<T> : Argument
     {
-        public new Activity<Location<T>> Expression { get; set; }
+        public Activity<Location<T>> Expression { get; set; }
 
         internal override Activity ExpressionActivity => Expression;
 

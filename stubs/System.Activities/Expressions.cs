@@ -20,8 +20,7 @@ namespace System.Activities.Expressions
 
         protected internal override Location<T> Evaluate(ActivityContext context)
         {
-            Location location = context.GetLocation(Variable);
-            return location as Location<T> ?? new DelegateLocation<T>(() => (T)location.ValueObject, value => location.ValueObject = value);
+            return context.GetLocation(Variable).As<T>();
         }
     }
 
@@ -37,20 +36,15 @@ namespace System.Activities.Expressions
         public string ExtensionPackageName { get; set; }
     }
 
-    /// <summary>Design-time data: the namespaces and references of the expressions. Only stored.</summary>
+    /// <summary>Design-time data: the namespaces and references of the expressions. The stand-in needs neither.</summary>
     public static class TextExpression
     {
-        private static readonly Runtime.CompilerServices.ConditionalWeakTable<object, object> namespaces = new Runtime.CompilerServices.ConditionalWeakTable<object, object>();
-        private static readonly Runtime.CompilerServices.ConditionalWeakTable<object, object> references = new Runtime.CompilerServices.ConditionalWeakTable<object, object>();
-
         public static void SetNamespacesForImplementation(object target, IList<string> namespaceNames)
         {
-            namespaces.AddOrUpdate(target, namespaceNames);
         }
 
         public static void SetReferencesForImplementation(object target, IList<AssemblyReference> assemblyReferences)
         {
-            references.AddOrUpdate(target, assemblyReferences);
         }
     }
 
@@ -104,8 +98,7 @@ namespace Microsoft.VisualBasic.Activities
 
         protected internal override Location<TResult> Evaluate(ActivityContext context)
         {
-            var location = (Location)context.EvaluateText(ExpressionText, true);
-            return location as Location<TResult> ?? new DelegateLocation<TResult>(() => (TResult)Conversion.To(location.ValueObject, typeof(TResult)), value => location.ValueObject = value);
+            return ((Location)context.EvaluateText(ExpressionText, true)).As<TResult>();
         }
     }
 }
