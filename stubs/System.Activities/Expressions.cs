@@ -1,5 +1,7 @@
 // Stand-in of the workflow engine (System.Activities): expression activities and design-time data.
 using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.Linq;
 using System.Activities.XamlIntegration;
 
 namespace System.Activities.Expressions
@@ -21,6 +23,17 @@ namespace System.Activities.Expressions
         protected internal override Location<T> Evaluate(ActivityContext context)
         {
             return context.GetLocation(Variable).As<T>();
+        }
+    }
+
+    /// <summary>A new object of the type, made by the constructor that takes the values of the arguments.</summary>
+    public sealed class New<TResult> : Activity<TResult>
+    {
+        public Collection<Argument> Arguments { get; } = new Collection<Argument>();
+
+        protected internal override TResult Evaluate(ActivityContext context)
+        {
+            return (TResult)Activator.CreateInstance(typeof(TResult), Arguments.Select(a => a.EvaluateValue(context, null)).ToArray());
         }
     }
 

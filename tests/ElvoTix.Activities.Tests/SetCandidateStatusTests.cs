@@ -9,10 +9,12 @@ namespace ElvoTix.Activities.Tests
         private const string Card = "<div id='courseStatus'><input id='courseStatus-input' type='text' value='B - Passiv vikar' />"
             + "<div>A - Aktiv vikar - 3 Bronze, ROV</div><div>B - Passiv vikar</div></div>";
 
+        private const string SavedNotice = "<div id='infoMessage'>Kandidat gemt.</div>";
+
         [Fact]
         public void OpensTheCardLogsTheChangeClicksTheNewStatusAndAsksToSave()
         {
-            Host.Page(Card);
+            Host.Page(Card + SavedNotice);
 
             Host.Run(new SetCandidateStatus(), ("in_CandidateId", "1138192"), ("in_NewStatus", "A - Aktiv vikar - 3 Bronze, ROV"));
 
@@ -24,6 +26,17 @@ namespace ElvoTix.Activities.Tests
                 "Click: <webctrl aaname='A - Aktiv vikar - 3 Bronze, ROV' parentid='courseStatus' tag='DIV' />",
                 "Message box: save?",
             }, Host.Log);
+        }
+
+        [Fact]
+        public void ASaveWhoseNoticeNeverAppearsEndsInAnError()
+        {
+            Host.Page(Card);
+
+            var error = Assert.Throws<System.Exception>(() => Host.Run(new SetCandidateStatus(), ("in_CandidateId", "1138192"), ("in_NewStatus", "A - Aktiv vikar - 3 Bronze, ROV")));
+
+            Assert.Equal("Could not save candidate status", error.Message);
+            Assert.Equal("Message box: save?", Host.Log[^1]);
         }
 
         [Fact]
